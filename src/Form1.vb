@@ -39,6 +39,7 @@ Public Class Form1
             Reader = New System.IO.StreamReader(Response.GetResponseStream())
             Dim Text As String
             Text = Reader.ReadToEnd()
+            Reader.Close()
             Dim Item As String
             Item = Application.ProductVersion
             If Text.Contains(Item) Then
@@ -91,6 +92,7 @@ Public Class Form1
             Reader = New System.IO.StreamReader(Response.GetResponseStream())
             Dim Data As String
             Data = Reader.ReadToEnd()
+            Reader.Close()
             Dim Notify As String
             Notify = Label1.Text
             If Data.Contains(Notify) Then
