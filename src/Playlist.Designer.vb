@@ -26,6 +26,8 @@ Partial Class playlist
         Me.File_Name = New System.Windows.Forms.ListBox()
         Me.File_Location = New System.Windows.Forms.ListBox()
         Me.btnAdd = New System.Windows.Forms.Button()
+        Me.BtnRemove = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
@@ -63,6 +65,32 @@ Partial Class playlist
         Me.btnAdd.Text = "Add File To Playlist"
         Me.btnAdd.UseVisualStyleBackColor = False
         '
+        'BtnRemove
+        '
+        Me.BtnRemove.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.BtnRemove.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.BtnRemove.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnRemove.Font = New System.Drawing.Font("Segoe UI", 14.0!, System.Drawing.FontStyle.Bold)
+        Me.BtnRemove.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.BtnRemove.Location = New System.Drawing.Point(360, 349)
+        Me.BtnRemove.Name = "BtnRemove"
+        Me.BtnRemove.Size = New System.Drawing.Size(104, 52)
+        Me.BtnRemove.TabIndex = 3
+        Me.BtnRemove.Text = "Remove"
+        Me.BtnRemove.UseVisualStyleBackColor = False
+        '
+        'Button1
+        '
+        Me.Button1.Anchor = System.Windows.Forms.AnchorStyles.None
+        Me.Button1.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1.Location = New System.Drawing.Point(470, 361)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(28, 28)
+        Me.Button1.TabIndex = 4
+        Me.Button1.Text = "?"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
         'Label3
         '
         Me.Label3.AutoSize = True
@@ -80,6 +108,8 @@ Partial Class playlist
         Me.BackColor = System.Drawing.Color.Gainsboro
         Me.ClientSize = New System.Drawing.Size(508, 430)
         Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.BtnRemove)
         Me.Controls.Add(Me.btnAdd)
         Me.Controls.Add(Me.File_Location)
         Me.Controls.Add(Me.File_Name)
@@ -95,6 +125,8 @@ Partial Class playlist
     Friend WithEvents File_Name As System.Windows.Forms.ListBox
     Friend WithEvents File_Location As System.Windows.Forms.ListBox
     Friend WithEvents btnAdd As System.Windows.Forms.Button
+    Friend WithEvents BtnRemove As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label3 As System.Windows.Forms.Label
 
 End Class

@@ -7,7 +7,7 @@ Imports System.Windows.Forms
 Public Class playlist
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' add the played file's name and its full location to the playlist
-        File_Name.Items.Add(Form1.OpenVideoDialog.SafeFileName)
+        File_Name.Items.Add(System.IO.Path.GetFileName(Form1.wmp.URL))
         ' Both lists gain an entry in the same click, which keeps their indexes aligned.
         File_Location.Items.Add(Form1.wmp.URL)
     End Sub
@@ -28,9 +28,9 @@ Public Class playlist
     End Sub
 
 
-    Private Sub BtnRemove_Click(sender As Object, e As EventArgs)
+    Private Sub BtnRemove_Click(sender As Object, e As EventArgs) Handles BtnRemove.Click
 
-        Dim i As Boolean = File_Location.Items(File_Location.SelectedItem)
+        Dim i As Boolean = File_Location.SelectedIndex <> -1
 
         If i = True Then
 
@@ -41,7 +41,7 @@ Public Class playlist
         End If
 
 
-        i = File_Name.Items(File_Name.SelectedItem)
+        i = File_Name.SelectedIndex <> -1
 
 
         If i = True Then
@@ -55,7 +55,7 @@ Public Class playlist
 
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         MessageBox.Show("First play any file from Player window, then click Add or remove to add or remove file(s) from play list.", "Media Player X", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
