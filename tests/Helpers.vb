@@ -59,6 +59,14 @@ Public MustInherit Class ProgramTest
         Return Seen
     End Function
 
+    ''' <summary>Plays a new empty file of this name through the menu item's file dialog; returns its path.</summary>
+    Protected Shared Function Open(ByVal Item As ToolStripMenuItem, ByVal Name As String) As String
+        Dim Path As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "mediaplayerx-tests")).FullName, Name)
+        IO.File.WriteAllText(Path, "")
+        Answer(Sub() Item.PerformClick(), Path)
+        Return Path
+    End Function
+
     ''' <summary>Shows the main window, which asks the update server in Load, failing on any message.</summary>
     Protected Shared Function MainWindow() As media_player_x.Form1
         Assert.Equal("", Answer(Sub() media_player_x.My.MyProject.Forms.Form1.Show()))

@@ -25,13 +25,10 @@ Public Class MainWindowTests
     <Fact>
     Public Sub OpenItemsHandTheChosenFileToThePlayerAndTheTitle()
         Dim Form1 = MainWindow()
-        Dim Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "mediaplayerx-tests")).FullName
         For Each Item As KeyValuePair(Of ToolStripMenuItem, String) In New Dictionary(Of ToolStripMenuItem, String) From {
                 {Form1.VideoToolStripMenuItem, "clip.mp4"}, {Form1.AudioToolStripMenuItem, "song.mp3"},
                 {Form1.ImageToolStripMenuItem, "photo.jpg"}, {Form1.OtherExtensionToolStripMenuItem, "notes.txt"}}
-            Dim Path As String = IO.Path.Combine(Folder, Item.Value)
-            IO.File.WriteAllText(Path, "")
-            Answer(Sub() Item.Key.PerformClick(), Path)
+            Dim Path As String = Open(Item.Key, Item.Value)
             Assert.Equal(Path, Form1.wmp.URL)
             Assert.Equal(Path, Form1.Text)
         Next

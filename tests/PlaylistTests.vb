@@ -5,7 +5,7 @@ Imports Xunit
 Public Class PlaylistTests
     Inherits ProgramTest
 
-    Private ReadOnly Folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "mediaplayerx-tests")).FullName
+    Private ReadOnly Clip, Song As String
     Private ReadOnly Playlist As media_player_x.playlist
 
     ''' <summary>Plays clip.mp4 through Open > Video and song.mp3 through Open > Audio, adding each.</summary>
@@ -13,18 +13,16 @@ Public Class PlaylistTests
         Dim Form1 = MainWindow()
         Form1.PlaylistToolStripMenuItem.PerformClick()
         Playlist = Program.Forms.playlist
-        For Each Item As KeyValuePair(Of System.Windows.Forms.ToolStripMenuItem, String) In New Dictionary(Of System.Windows.Forms.ToolStripMenuItem, String) From {
-                {Form1.VideoToolStripMenuItem, "clip.mp4"}, {Form1.AudioToolStripMenuItem, "song.mp3"}}
-            IO.File.WriteAllText(IO.Path.Combine(Folder, Item.Value), "")
-            Answer(Sub() Item.Key.PerformClick(), IO.Path.Combine(Folder, Item.Value))
-            Playlist.btnAdd.PerformClick()
-        Next
+        Clip = Open(Form1.VideoToolStripMenuItem, "clip.mp4")
+        Playlist.btnAdd.PerformClick()
+        Song = Open(Form1.AudioToolStripMenuItem, "song.mp3")
+        Playlist.btnAdd.PerformClick()
     End Sub
 
     <Fact>
     Public Sub AddListsEachPlayedFileByItsOwnNameBesideItsLocation()
         Assert.Equal({"clip.mp4", "song.mp3"}, Playlist.File_Name.Items.Cast(Of String)())
-        Assert.Equal({IO.Path.Combine(Folder, "clip.mp4"), IO.Path.Combine(Folder, "song.mp3")}, Playlist.File_Location.Items.Cast(Of String)())
+        Assert.Equal({Clip, Song}, Playlist.File_Location.Items.Cast(Of String)())
     End Sub
 
     <Fact>
@@ -32,7 +30,7 @@ Public Class PlaylistTests
         Playlist.File_Name.SelectedIndex = 0
         Assert.Equal(0, Playlist.File_Location.SelectedIndex)
         GetType(System.Windows.Forms.Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Playlist.File_Name, {EventArgs.Empty})
-        Assert.Equal(IO.Path.Combine(Folder, "clip.mp4"), Program.Forms.Form1.wmp.URL)
+        Assert.Equal(Clip, Program.Forms.Form1.wmp.URL)
     End Sub
 
     <Fact>
@@ -40,7 +38,7 @@ Public Class PlaylistTests
         Playlist.File_Name.SelectedIndex = 0
         Assert.Equal("", Answer(Sub() Playlist.BtnRemove.PerformClick()))
         Assert.Equal({"song.mp3"}, Playlist.File_Name.Items.Cast(Of String)())
-        Assert.Equal({IO.Path.Combine(Folder, "song.mp3")}, Playlist.File_Location.Items.Cast(Of String)())
+        Assert.Equal({Song}, Playlist.File_Location.Items.Cast(Of String)())
     End Sub
 
     <Fact>
