@@ -195,34 +195,34 @@ Partial Class Form1
         'OpenVideoDialog
         '
         Me.OpenVideoDialog.FileName = "No file selected"
-        Me.OpenVideoDialog.Filter = "MP4 File (*.mp4)|"
+        Me.OpenVideoDialog.Filter = "MP4 File (*.mp4)|*.mp4"
         Me.OpenVideoDialog.Multiselect = True
         Me.OpenVideoDialog.Title = "Play Video in Media Player X"
         '
         'OpenStreamFilesDialog
         '
         Me.OpenStreamFilesDialog.FileName = "No file selected"
-        Me.OpenStreamFilesDialog.Filter = "ASX File (*.asx)|"
+        Me.OpenStreamFilesDialog.Filter = "ASX File (*.asx)|*.asx"
         Me.OpenStreamFilesDialog.Multiselect = True
         Me.OpenStreamFilesDialog.Title = "Play Stream in Media Player X"
         '
         'OpenAudioDialog
         '
-        Me.OpenAudioDialog.Filter = "MP3 File (*.mp3)|"
+        Me.OpenAudioDialog.Filter = "MP3 File (*.mp3)|*.mp3"
         Me.OpenAudioDialog.Multiselect = True
         Me.OpenAudioDialog.Title = "Play Audio in Media Player X"
         '
         'OpenImageDialog
         '
         Me.OpenImageDialog.FileName = "No file selected"
-        Me.OpenImageDialog.Filter = "JPG File (*.jpg)|"
+        Me.OpenImageDialog.Filter = "JPG File (*.jpg)|*.jpg"
         Me.OpenImageDialog.Multiselect = True
         Me.OpenImageDialog.Title = "Slideshow Image in Media Player X"
         '
         'OpenAnyFileDialog
         '
         Me.OpenAnyFileDialog.FileName = "No file selected"
-        Me.OpenAnyFileDialog.Filter = "Any File (*.*)|"
+        Me.OpenAnyFileDialog.Filter = "Any File (*.*)|*.*"
         Me.OpenAnyFileDialog.Multiselect = True
         Me.OpenAnyFileDialog.Title = "Play Any Other file in Media Player X"
         '

@@ -26,15 +26,19 @@ Public Class Form1
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PlaylistToolStripMenuItem.Enabled = True
-        ' IsAvailable only reports that some network connection exists. The server may still be
-        ' unreachable when GetResponse is called.
+        ' IsAvailable only reports that some network connection exists. When the server can't be
+        ' reached or answers with an error, GetResponse throws and the program starts without the check.
         If My.Computer.Network.IsAvailable = True Then
             Dim Request As System.Net.HttpWebRequest
             Request = System.Net.HttpWebRequest.Create("http://updates.example/quaverex_software/media_player_x/version.txt")
             Dim Response As System.Net.HttpWebResponse
             ' GetResponse blocks the UI thread inside Load, so the window appears only after the
             ' download finishes.
-            Response = Request.GetResponse
+            Try
+                Response = Request.GetResponse
+            Catch ex As System.Net.WebException
+                Exit Sub
+            End Try
             Dim Reader As System.IO.StreamReader
             Reader = New System.IO.StreamReader(Response.GetResponseStream())
             Dim Text As String
@@ -87,7 +91,12 @@ Public Class Form1
             Dim Request As System.Net.HttpWebRequest
             Request = System.Net.HttpWebRequest.Create("http://updates.example/quaverex_software/media_player_x/Notifications.txt")
             Dim Response As System.Net.HttpWebResponse
-            Response = Request.GetResponse
+            Try
+                Response = Request.GetResponse
+            Catch ex As System.Net.WebException
+                MessageBox.Show("We lost Secure SSL (HTTPS) connection with server. Please try again.", "Quaverex Network Plug In 1.3beta (OnlyPremium)", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             Dim Reader As System.IO.StreamReader
             Reader = New System.IO.StreamReader(Response.GetResponseStream())
             Dim Data As String
@@ -102,7 +111,6 @@ Public Class Form1
                 Exit Sub
             End If
         Else
-            ' This message is shown only when no network connection is reported at all.
             MessageBox.Show("We lost Secure SSL (HTTPS) connection with server. Please try again.", "Quaverex Network Plug In 1.3beta (OnlyPremium)", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
 

@@ -6,7 +6,7 @@ Public Class MainWindowTests
     Inherits ProgramTest
 
     <Fact>
-    Public Sub StartShowsForm1AsMainFormWithNoMessageWhenThisVersionIsListed()
+    Public Sub StartShowsForm1AsMainFormWithNoMessageWhenThisVersionIsListedOrTheServerFails()
         Dim Shown As Boolean = False
         AddHandler Program.Forms.Form1.Shown, Sub()
                                                   Shown = True
@@ -14,6 +14,8 @@ Public Class MainWindowTests
                                               End Sub
         Assert.Equal("", Answer(Sub() Program.Application.Run(New String() {})))
         Assert.True(Shown)
+        IO.File.Delete(IO.Path.Combine("www", "version.txt"))
+        Assert.True(MainWindow().Visible)
     End Sub
 
     <Fact>

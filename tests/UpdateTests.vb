@@ -5,7 +5,7 @@ Public Class UpdateTests
     Inherits ProgramTest
 
     <Fact>
-    Public Sub CheckNotificationsOpensTheWindowOnlyWhenTheMarkerIsMissing()
+    Public Sub CheckNotificationsOpensTheWindowOnlyWhenTheMarkerIsMissingAndSaysWhenTheServerFails()
         Dim Form1 = MainWindow()
         Serve("Notifications.txt", "1.0.0.0")
         Assert.Equal("No new notifications: No new notifications to show." & vbLf, Answer(Sub() Form1.CheckNotificationsToolStripMenuItem.PerformClick()))
@@ -13,6 +13,9 @@ Public Class UpdateTests
         Serve("Notifications.txt", "Version 2.0 is out.")
         Assert.Equal("", Answer(Sub() Form1.CheckNotificationsToolStripMenuItem.PerformClick()))
         Assert.True(Program.Forms.Notifications.Visible)
+        IO.File.Delete(IO.Path.Combine("www", "Notifications.txt"))
+        Assert.Equal("Quaverex Network Plug In 1.3beta (OnlyPremium): We lost Secure SSL (HTTPS) connection with server. Please try again." & vbLf,
+                     Answer(Sub() Form1.CheckNotificationsToolStripMenuItem.PerformClick()))
     End Sub
 
     <Fact>
