@@ -19,7 +19,7 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Public Sub CheckForUpdatesOffersTheDownloadOnlyWhenThisVersionIsNotListed()
+    Public Sub CheckForUpdatesOffersTheDownloadOnlyWhenThisVersionIsNotListedAndSaysWhenTheServerFails()
         Dim Form1 = MainWindow()
         Form1.CheckForUpdatesToolStripMenuItem.PerformClick()
         Assert.Equal("Media Player X 1.0.0.0 is the current version.", Program.Forms.updater.Label1.Text)
@@ -29,5 +29,10 @@ Public Class UpdateTests
         Form1.CheckForUpdatesToolStripMenuItem.PerformClick()
         Assert.Equal("A newer version of Media Player X is available.", Program.Forms.updater.Label1.Text)
         Assert.True(Program.Forms.updater.btnDownload.Visible)
+        Program.Forms.updater.Close()
+        IO.File.Delete(IO.Path.Combine("www", "version.txt"))
+        Form1.CheckForUpdatesToolStripMenuItem.PerformClick()
+        Assert.Equal("The update server can't be reached. Please try again.", Program.Forms.updater.Label1.Text)
+        Assert.False(Program.Forms.updater.btnDownload.Visible)
     End Sub
 End Class
