@@ -16,7 +16,7 @@ Public Class Form1
         shortcuts.Show()
     End Sub
 
-    Private Sub PlaylistToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlaylistToolStripMenuItem.Click
+    Private Sub PlaylistToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlaylistToolStripMenuItem.Click
         playlist.Show()
     End Sub
 

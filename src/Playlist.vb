@@ -17,13 +17,13 @@ Public Class playlist
     ''' Selecting a name selects the location at the same index, and a cleared selection (-1) clears
     ''' both.
     ''' </summary>
-    Private Sub LbNama_SelectedIndexChanged(sender As Object, e As EventArgs) Handles File_Name.SelectedIndexChanged
+    Private Sub File_Name_SelectedIndexChanged(sender As Object, e As EventArgs) Handles File_Name.SelectedIndexChanged
         ' locate where the selected item with both listbox ( like some sort of indexed listbox )
         File_Location.SelectedIndex = File_Name.SelectedIndex
     End Sub
 
 
-    Private Sub LbNama_DoubleClick(sender As Object, e As EventArgs) Handles File_Name.DoubleClick
+    Private Sub File_Name_DoubleClick(sender As Object, e As EventArgs) Handles File_Name.DoubleClick
         Form1.wmp.URL = File_Location.SelectedItem
     End Sub
 
