@@ -34,7 +34,7 @@ Partial Class Form1
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.PlaylistToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.KeybordShortcutsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KeyboardShortcutsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.VersionToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CheckNotificationsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -124,17 +124,17 @@ Partial Class Form1
         '
         'HelpToolStripMenuItem
         '
-        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KeybordShortcutsToolStripMenuItem, Me.VersionToolStripMenuItem, Me.CheckNotificationsToolStripMenuItem})
+        Me.HelpToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KeyboardShortcutsToolStripMenuItem, Me.VersionToolStripMenuItem, Me.CheckNotificationsToolStripMenuItem})
         Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
         Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
         Me.HelpToolStripMenuItem.Text = "Help"
         '
-        'KeybordShortcutsToolStripMenuItem
+        'KeyboardShortcutsToolStripMenuItem
         '
-        Me.KeybordShortcutsToolStripMenuItem.Image = My.Resources.Resources.Desktop_Keyboard_Shortcuts_32
-        Me.KeybordShortcutsToolStripMenuItem.Name = "KeybordShortcutsToolStripMenuItem"
-        Me.KeybordShortcutsToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
-        Me.KeybordShortcutsToolStripMenuItem.Text = "Keyboard Shortcuts"
+        Me.KeyboardShortcutsToolStripMenuItem.Image = My.Resources.Resources.Desktop_Keyboard_Shortcuts_32
+        Me.KeyboardShortcutsToolStripMenuItem.Name = "KeyboardShortcutsToolStripMenuItem"
+        Me.KeyboardShortcutsToolStripMenuItem.Size = New System.Drawing.Size(178, 22)
+        Me.KeyboardShortcutsToolStripMenuItem.Text = "Keyboard Shortcuts"
         '
         'VersionToolStripMenuItem
         '
@@ -267,7 +267,7 @@ Partial Class Form1
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MediaPlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FreeUsefulProgramsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents KeybordShortcutsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KeyboardShortcutsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PlaylistToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenVideoDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents CheckForUpdatesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -12,7 +12,7 @@ Public Class Form1
         Process.Start("http://software-home.example/")
     End Sub
 
-    Private Sub KeybordShortcutsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeybordShortcutsToolStripMenuItem.Click
+    Private Sub KeyboardShortcutsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KeyboardShortcutsToolStripMenuItem.Click
         shortcuts.Show()
     End Sub
 

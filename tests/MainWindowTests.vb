@@ -38,7 +38,7 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub KeyboardShortcutsOpensTheShortcutsWindow()
-        MainWindow().KeybordShortcutsToolStripMenuItem.PerformClick()
+        MainWindow().KeyboardShortcutsToolStripMenuItem.PerformClick()
         Assert.True(Program.Forms.shortcuts.Visible)
     End Sub
 
