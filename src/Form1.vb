@@ -44,9 +44,7 @@ Public Class Form1
             Dim Text As String
             Text = Reader.ReadToEnd()
             Reader.Close()
-            Dim Item As String
-            Item = Application.ProductVersion
-            If Text.Contains(Item) Then
+            If Text.Contains(Application.ProductVersion) Then
 
             Else
                 MessageBox.Show("New Version available. After clicking on OK button you will be redirected on Download Page.", "Quaverex Updater Plug In 1.0beta (OnlyPremium)", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -102,9 +100,7 @@ Public Class Form1
             Dim Data As String
             Data = Reader.ReadToEnd()
             Reader.Close()
-            Dim Notify As String
-            Notify = Label1.Text
-            If Data.Contains(Notify) Then
+            If Data.Contains(Label1.Text) Then
                 MessageBox.Show("No new notifications to show.", "No new notifications", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 Notifications.Show()

@@ -30,9 +30,7 @@ Public Class playlist
 
     Private Sub BtnRemove_Click(sender As Object, e As EventArgs) Handles BtnRemove.Click
 
-        Dim i As Boolean = File_Location.SelectedIndex <> -1
-
-        If i = True Then
+        If File_Location.SelectedIndex <> -1 Then
 
             File_Location.Items.Remove(File_Location.SelectedItem)
 
@@ -41,10 +39,7 @@ Public Class playlist
         End If
 
 
-        i = File_Name.SelectedIndex <> -1
-
-
-        If i = True Then
+        If File_Name.SelectedIndex <> -1 Then
 
             File_Name.Items.Remove(File_Name.SelectedItem)
 
